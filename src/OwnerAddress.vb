@@ -1,0 +1,67 @@
+Imports System.Runtime.Serialization
+Imports TALMEBEX.Services.Base.BusinessObjects
+
+<DebuggerStepThrough()> _
+<System.CodeDom.Compiler.GeneratedCode("System.Runtime.Serialization", "4.0.0.0")> _
+<DataContract(Name:="OwnerAddress", [Namespace]:="http://schemas.datacontract.org/2004/07/TALMEBEX.Services.VendorManagement.BusinessObjects")> _
+Public Class OwnerAddress
+    Inherits WICBusinessObject
+    <DataMember()> _
+    Public Property AddressTypeCd() As String
+
+    <DataMember()> _
+    Public Property City() As String
+
+    <DataMember()> _
+    Public Property CountyNm() As String
+
+    <DataMember()> _
+    Public Property ID() As Guid
+
+    ''' <summary>
+    ''' Missing dates arrive as Date.MinValue and missing staff IDs as Guid.Empty.
+    ''' </summary>
+    <DataMember()> _
+    Public Property InsertDt() As Date
+
+    <DataMember()> _
+    Public Property InsertStfpID() As Guid
+
+    <DataMember()> _
+    Public Property Location() As String
+
+    <DataMember()> _
+    Public Property ModifyDt() As Date
+
+    <DataMember()> _
+    Public Property ModifyStfpID() As Guid
+
+    <DataMember()> _
+    Public Property POBox() As String
+
+    <DataMember()> _
+    Public Property State() As String
+
+    <DataMember()> _
+    Public Property StreetAddrLine1() As String
+
+    <DataMember()> _
+    Public Property StreetAddrLine2() As String
+
+    <DataMember()> _
+    Public Property Suite() As String
+
+    ''' <summary>
+    ''' Here the name is VOwn_ID with an uppercase ID; element names are case-sensitive, so keep
+    ''' it as written.
+    ''' </summary>
+    <DataMember()> _
+    Public Property VOwn_ID() As Guid
+
+    <DataMember()> _
+    Public Property ZipCode() As String
+
+    <DataMember()> _
+    Public Property ZipPlus4() As String
+
+End Class
