@@ -5,6 +5,10 @@
 ' their ID, and each Get answers what its arguments select from what was stored.
 Namespace StandIn
 
+    ''' <summary>
+    ''' IncludeExceptionDetailInFaults lets an untyped fault reach the client with its own message
+    ''' under Mono, which otherwise sends a generic text in its place.
+    ''' </summary>
     <ServiceBehavior(InstanceContextMode:=InstanceContextMode.Single, IncludeExceptionDetailInFaults:=True)>
     Public Class VendorManagementService
         Implements IVendorManagementService
