@@ -36,7 +36,7 @@ Friend Module TestShell
     ''' Closes the stand-in at VendorManagementEndPoint's address; OpenStandIns opens a new one.
     ''' </summary>
     Friend Sub CloseConnected()
-        _connected.Close()
+        If _connected IsNot Nothing Then _connected.Close()
         _connected = Nothing
     End Sub
 
