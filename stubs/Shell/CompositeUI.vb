@@ -81,11 +81,15 @@ Namespace Microsoft.Practices.CompositeUI
         ''' exception instead.
         ''' </summary>
         Public Function [Get](Of T)(ByVal ensureExists As Boolean) As T
+            Return CType(Find(GetType(T), ensureExists), T)
+        End Function
+
+        Private Function Find(ByVal serviceType As Type, ByVal ensureExists As Boolean) As Object
             Dim service As Object = Nothing
-            If Not _services.TryGetValue(GetType(T), service) AndAlso ensureExists Then
-                Throw New InvalidOperationException("No service is registered as " & GetType(T).FullName & ".")
+            If Not _services.TryGetValue(serviceType, service) AndAlso ensureExists Then
+                Throw New InvalidOperationException("No service is registered as " & serviceType.FullName & ".")
             End If
-            Return CType(service, T)
+            Return service
         End Function
 
         ''' <summary>
@@ -96,15 +100,7 @@ Namespace Microsoft.Practices.CompositeUI
             Dim service As New TService()
             For Each prop As System.Reflection.PropertyInfo In GetType(TService).GetProperties()
                 If prop.IsDefined(GetType(ServiceDependencyAttribute), True) Then
-                    If prop.PropertyType Is GetType(WorkItem) Then
-                        prop.SetValue(service, _workItem, Nothing)
-                    Else
-                        Dim dependency As Object = Nothing
-                        If Not _services.TryGetValue(prop.PropertyType, dependency) Then
-                            Throw New InvalidOperationException("No service is registered as " & prop.PropertyType.FullName & ".")
-                        End If
-                        prop.SetValue(service, dependency, Nothing)
-                    End If
+                    prop.SetValue(service, If(prop.PropertyType Is GetType(WorkItem), _workItem, Find(prop.PropertyType, True)), Nothing)
                 End If
             Next
             _services(GetType(TRegisterAs)) = service
