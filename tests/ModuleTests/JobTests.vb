@@ -50,9 +50,11 @@ Public Class JobTests
 
         vendors.SaveVendor(vendor.ID, entity)
 
+        Dim open = OpenChannels.Count
         Dim readBack = Assert.Single(vendors.GetVendor(vendor.ID).VendorList)
         Assert.Equal("Corner Market", readBack.StoreName)
         Assert.Equal(4711, readBack.FFVendorID)
+        Assert.Equal(open, OpenChannels.Count)
     End Sub
 
     <Fact>
@@ -188,8 +190,10 @@ Public Class JobTests
             .VendorPeerGroupList = {New VendorPeerGroup With {.ID = Guid.NewGuid(), .Vend_ID = vendorID, .GeographicCd = "U"},
                                     New VendorPeerGroup With {.ID = Guid.NewGuid(), .Vend_ID = vendorID, .GeographicCd = "R"},
                                     New VendorPeerGroup With {.ID = Guid.NewGuid(), .Vend_ID = Guid.NewGuid(), .GeographicCd = "X"}}})
+        Dim open = OpenChannels.Count
 
         Assert.Equal({"R", "U"}, vendors.GetVendorPeerGroup(vendorID).VendorPeerGroupList.Select(Function(p) p.GeographicCd).OrderBy(Function(c) c))
+        Assert.Equal(open, OpenChannels.Count)
     End Sub
 
     <Fact>
@@ -199,8 +203,10 @@ Public Class JobTests
         Dim startDate = New Date(2026, 1, 1), endDate = New Date(2026, 12, 31)
         vendors.SaveRSRVendor(id, startDate, endDate, New VendorRSRDatasetEntity With {
             .RSRVendorList = {New RSRVendor With {.ID = id, .StoreName = "Corner Market", .RecordedDt = New Date(2026, 3, 1)}}})
+        Dim open = OpenChannels.Count
 
         Assert.Equal("Corner Market", Assert.Single(vendors.GetRSRVendor(id, startDate, endDate).RSRVendorList).StoreName)
+        Assert.Equal(open, OpenChannels.Count)
     End Sub
 
     <Fact>
@@ -265,10 +271,12 @@ Public Class JobTests
             New ARFD4 With {.ID = Guid.NewGuid(), .CardNr = card, .PaidAmt = 30D, .LocalTxnDtTime = New DateTimeOffset(2025, 5, 1, 10, 0, 0, TimeSpan.Zero)},
             New ARFD4 With {.ID = Guid.NewGuid(), .CardNr = 1D, .PaidAmt = 40D, .LocalTxnDtTime = New DateTimeOffset(2026, 5, 1, 10, 0, 0, TimeSpan.Zero)}}}}
         vendors.SaveVendor(vendor.ID, entity)
+        Dim open = OpenChannels.Count
 
         Dim found = vendors.SearchARFD4(vendor.ID, card, New Date(2026, 1, 1), New Date(2026, 12, 31))
 
         Assert.Equal({10D, 20D}, found.ARFD4List.Select(Function(r) r.PaidAmt).OrderBy(Function(a) a))
+        Assert.Equal(open, OpenChannels.Count)
     End Sub
 
     <Fact>

@@ -466,18 +466,18 @@ Public Class VendorManagementProxyService
     End Function
 
     ''' <summary>
-    ''' Fetches the peer group for id. Unlike most calls here, the client is not wrapped in a Using
-    ''' block.
+    ''' Fetches the peer group for id.
     ''' </summary>
     Public Function GetVendorPeerGroup(ByVal id As Guid) As TALMEBEX.Services.VendorManagement.BusinessObjects.VendorPeerGroupDatasetEntity Implements IVendorManagementProxyService.GetVendorPeerGroup
         Dim result As TALMEBEX.Services.VendorManagement.BusinessObjects.VendorPeerGroupDatasetEntity = New TALMEBEX.Services.VendorManagement.BusinessObjects.VendorPeerGroupDatasetEntity()
         Try
-            Dim client As New VendorManagementServiceClient(_endPoint)
-            Dim sessionId As Guid
-            If _workitem.Items.Contains("SessionID") Then
-                sessionId = CType(_workitem.Items.Get("SessionID"), Guid)
-            End If
-            result = client.GetVendorPeerGroup(sessionId, id)
+            Using client As New VendorManagementServiceClient(_endPoint)
+                Dim sessionId As Guid
+                If _workitem.Items.Contains("SessionID") Then
+                    sessionId = CType(_workitem.Items.Get("SessionID"), Guid)
+                End If
+                result = client.GetVendorPeerGroup(sessionId, id)
+            End Using
 
         Catch ex As ServiceModel.FaultException(Of TALMEBEX.Services.Base.BusinessObjects.TALMEBEXServiceException)
             If ex.Message.Equals("Session does not exist", StringComparison.CurrentCultureIgnoreCase) Then
@@ -502,17 +502,18 @@ Public Class VendorManagementProxyService
         Return result
     End Function
     ''' <summary>
-    ''' Fetches one vendor by id. The client is not wrapped in a Using block.
+    ''' Fetches one vendor by id.
     ''' </summary>
     Public Function GetVendor(ByVal id As Guid) As TALMEBEX.Services.VendorManagement.BusinessObjects.VendorDatasetEntity Implements IVendorManagementProxyService.GetVendor
         Dim result As TALMEBEX.Services.VendorManagement.BusinessObjects.VendorDatasetEntity = New TALMEBEX.Services.VendorManagement.BusinessObjects.VendorDatasetEntity()
         Try
-            Dim client As New VendorManagementServiceClient(_endPoint)
-            Dim sessionId As Guid
-            If _workitem.Items.Contains("SessionID") Then
-                sessionId = CType(_workitem.Items.Get("SessionID"), Guid)
-            End If
-            result = client.GetVendor(sessionId, id)
+            Using client As New VendorManagementServiceClient(_endPoint)
+                Dim sessionId As Guid
+                If _workitem.Items.Contains("SessionID") Then
+                    sessionId = CType(_workitem.Items.Get("SessionID"), Guid)
+                End If
+                result = client.GetVendor(sessionId, id)
+            End Using
 
         Catch ex As ServiceModel.FaultException(Of TALMEBEX.Services.Base.BusinessObjects.TALMEBEXServiceException)
             If ex.Message.Equals("Session does not exist", StringComparison.CurrentCultureIgnoreCase) Then
@@ -543,12 +544,13 @@ Public Class VendorManagementProxyService
     Public Function GetRSRVendor(ByVal id As Guid, ByVal startdate As Date, ByVal enddate As Date) As TALMEBEX.Services.VendorManagement.BusinessObjects.VendorRSRDatasetEntity Implements IVendorManagementProxyService.GetRSRVendor
         Dim result As TALMEBEX.Services.VendorManagement.BusinessObjects.VendorRSRDatasetEntity = New TALMEBEX.Services.VendorManagement.BusinessObjects.VendorRSRDatasetEntity()
         Try
-            Dim client As New VendorManagementServiceClient(_endPoint)
-            Dim sessionId As Guid
-            If _workitem.Items.Contains("SessionID") Then
-                sessionId = CType(_workitem.Items.Get("SessionID"), Guid)
-            End If
-            result = client.GetRSRVendor(sessionId, id, startdate, enddate)
+            Using client As New VendorManagementServiceClient(_endPoint)
+                Dim sessionId As Guid
+                If _workitem.Items.Contains("SessionID") Then
+                    sessionId = CType(_workitem.Items.Get("SessionID"), Guid)
+                End If
+                result = client.GetRSRVendor(sessionId, id, startdate, enddate)
+            End Using
 
         Catch ex As ServiceModel.FaultException(Of TALMEBEX.Services.Base.BusinessObjects.TALMEBEXServiceException)
             If ex.Message.Equals("Session does not exist", StringComparison.CurrentCultureIgnoreCase) Then
@@ -1550,20 +1552,19 @@ Public Class VendorManagementProxyService
         Return result
     End Function
     ''' <summary>
-    ''' Searches ARFD4 records for vendor VendID, card CardNr and the date range. The client is not
-    ''' wrapped in a Using block.
+    ''' Searches ARFD4 records for vendor VendID, card CardNr and the date range.
     ''' </summary>
     Public Function SearchARFD4(ByVal VendID As System.Guid, ByVal CardNr As Decimal, ByVal StartDate As Date, ByVal EndDate As Date) As ARFD4SearchDatasetEntity Implements IVendorManagementProxyService.SearchARFD4
         Dim result As New ARFD4SearchDatasetEntity
         ' Declared outside the Try; the value is read inside it on every attempt.
         Dim sessionID As Guid
         Try
-            Dim client As VendorManagementServiceClient
-            client = New VendorManagementServiceClient(_endPoint)
-            If _workitem.Items.Contains("SessionID") Then
-                sessionID = CType(_workitem.Items.Get("SessionID"), Guid)
-            End If
-            result = client.SearchARFD4(sessionID, VendID, CardNr, StartDate, EndDate)
+            Using client As New VendorManagementServiceClient(_endPoint)
+                If _workitem.Items.Contains("SessionID") Then
+                    sessionID = CType(_workitem.Items.Get("SessionID"), Guid)
+                End If
+                result = client.SearchARFD4(sessionID, VendID, CardNr, StartDate, EndDate)
+            End Using
         Catch ex As ServiceModel.FaultException(Of TALMEBEX.Services.Base.BusinessObjects.TALMEBEXServiceException)
             If ex.Message.Equals("Session does not exist", StringComparison.CurrentCultureIgnoreCase) Then
                 _workitem.RootWorkItem.Items.Add(True, "SetForLoginAgain")
