@@ -1,6 +1,7 @@
 ''' <summary>
 ''' A connectivity problem opens the "Connectivity Problem" dialog with its reason; Retry repeats
-''' the call and Cancel ends the application (job 20).
+''' the call and Cancel ends the application (job 20). Without a work item there is no dialog: the
+''' problem is thrown to the caller.
 ''' </summary>
 Public Class ConnectivityTests
 
@@ -15,6 +16,18 @@ Public Class ConnectivityTests
 
         Assert.True(isGood)
         Assert.EndsWith("Reason: Remote endpoint could not be found or reached.", dialog.Result)
+    End Sub
+
+    <Fact>
+    Public Sub WithoutAWorkItemASaveThrowsTheConnectivityProblem()
+        CloseConnected()
+        Try
+            Using vendors As New VendorManagementProxyService()
+                Assert.Throws(Of Exception)(Sub() vendors.SaveGroupTraining(New GroupTrainingDatasetEntity()))
+            End Using
+        Finally
+            OpenStandIns()
+        End Try
     End Sub
 
     <Fact>

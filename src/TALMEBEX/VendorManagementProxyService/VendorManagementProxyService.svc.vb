@@ -59,9 +59,9 @@ Public Class VendorManagementProxyService
 #Region " Exceptions"
     ''' <summary>
     ''' Decides what happens after a failure that is not a SOAP fault. Only a CommunicationException
-    ''' or one of its subclasses produces a return value: the user's Retry or Cancel choice, or
-    ''' Retry at once when there is no work item. Every other exception type is thrown again from
-    ''' here, so callers get a value only for connectivity problems. Callers treat Retry as "repeat
+    ''' or one of its subclasses produces a return value: the user's Retry or Cancel choice. Without
+    ''' a work item it is thrown again, as is every other exception type, so callers get a value
+    ''' only for connectivity problems that the user was asked about. Callers treat Retry as "repeat
     ''' the call" and anything else as "end the process".
     ''' </summary>
     Private Function ReThrowException(ByVal ex As System.Exception) As MsgBoxResult
@@ -72,9 +72,7 @@ Public Class VendorManagementProxyService
         ' those Catch clauses are removed or reordered, server faults would open the connectivity
         ' dialog instead of being rethrown.
         If TypeOf (ex) Is ServiceModel.CommunicationException Then
-            ' Without a work item the user is not asked and Retry comes back immediately. The
-            ' caller then repeats the call with no pause, recursing for as long as the failure
-            ' lasts.
+            ' Without a work item the user is not asked, and the failure is thrown again.
             If Not (_workitem Is Nothing) Then
                 Dim reason As String = GetCommunicationExceptionReason(CType(ex, ServiceModel.CommunicationException))
                 ' The DialogResult is cast straight to MsgBoxResult. This works because Retry (4)
@@ -90,7 +88,7 @@ Public Class VendorManagementProxyService
                     MessageBoxButtons.RetryCancel, _
                     MessageBoxIcon.Question), MsgBoxResult)
             Else
-                result = MsgBoxResult.Retry
+                Throw New System.Exception(ex.Message, ex.InnerException)
             End If
         Else
             ' The new exception carries only the message and the original's inner exception. The
