@@ -20,14 +20,11 @@ Public Class ConnectivityTests
 
     <Fact>
     Public Sub WithoutAWorkItemASaveThrowsTheConnectivityProblem()
+        ' The next StartModule opens a new stand-in.
         CloseConnected()
-        Try
-            Using vendors As New VendorManagementProxyService()
-                Assert.Throws(Of Exception)(Sub() vendors.SaveGroupTraining(New GroupTrainingDatasetEntity()))
-            End Using
-        Finally
-            OpenStandIns()
-        End Try
+        Using vendors As New VendorManagementProxyService()
+            Assert.Throws(Of Exception)(Sub() vendors.SaveGroupTraining(New GroupTrainingDatasetEntity()))
+        End Using
     End Sub
 
     <Fact>
