@@ -1,5 +1,3 @@
-Imports System.ServiceModel.Channels
-
 ''' <summary>
 ''' The encoding "countOpenChannels" of App.config's custom binding: counts the channels of the
 ''' module's service clients that were made and are not closed or aborted yet.
@@ -21,7 +19,7 @@ Public Class OpenChannels
         End Get
     End Property
 
-    Protected Overrides Function CreateBindingElement() As BindingElement
+    Protected Overrides Function CreateBindingElement() As Channels.BindingElement
         Return New Element()
     End Function
 
@@ -29,29 +27,29 @@ Public Class OpenChannels
     ''' basicHttpBinding's encoding, text in SOAP 1.1, whose factories count their channels.
     ''' </summary>
     Private Class Element
-        Inherits MessageEncodingBindingElement
+        Inherits Channels.MessageEncodingBindingElement
 
-        Private ReadOnly _text As New TextMessageEncodingBindingElement(MessageVersion.Soap11, Text.Encoding.UTF8)
+        Private ReadOnly _text As New Channels.TextMessageEncodingBindingElement(Channels.MessageVersion.Soap11, Text.Encoding.UTF8)
 
-        Public Overrides Property MessageVersion As MessageVersion
+        Public Overrides Property MessageVersion As Channels.MessageVersion
             Get
                 Return _text.MessageVersion
             End Get
-            Set(ByVal value As MessageVersion)
+            Set(ByVal value As Channels.MessageVersion)
                 _text.MessageVersion = value
             End Set
         End Property
 
-        Public Overrides Function CreateMessageEncoderFactory() As MessageEncoderFactory
+        Public Overrides Function CreateMessageEncoderFactory() As Channels.MessageEncoderFactory
             Return _text.CreateMessageEncoderFactory()
         End Function
 
-        Public Overrides Function BuildChannelFactory(Of TChannel)(ByVal context As BindingContext) As IChannelFactory(Of TChannel)
+        Public Overrides Function BuildChannelFactory(Of TChannel)(ByVal context As Channels.BindingContext) As Channels.IChannelFactory(Of TChannel)
             context.BindingParameters.Add(Me)
             Return New Factory(Of TChannel)(context.BuildInnerChannelFactory(Of TChannel)())
         End Function
 
-        Public Overrides Function Clone() As BindingElement
+        Public Overrides Function Clone() As Channels.BindingElement
             Return New Element()
         End Function
     End Class
@@ -60,11 +58,11 @@ Public Class OpenChannels
     ''' Hands on the channels of the factory beneath it, counting each until it closes.
     ''' </summary>
     Private Class Factory(Of TChannel)
-        Inherits ChannelFactoryBase(Of TChannel)
+        Inherits Channels.ChannelFactoryBase(Of TChannel)
 
-        Private ReadOnly _inner As IChannelFactory(Of TChannel)
+        Private ReadOnly _inner As Channels.IChannelFactory(Of TChannel)
 
-        Public Sub New(ByVal inner As IChannelFactory(Of TChannel))
+        Public Sub New(ByVal inner As Channels.IChannelFactory(Of TChannel))
             _inner = inner
         End Sub
 
