@@ -44,6 +44,10 @@ Friend Module TestShell
     ''' A root WorkItem with "Connected", the sign-in and the started module, as a shell makes it.
     ''' </summary>
     Friend Function StartModule(Optional ByVal isConnected As Boolean = True, Optional ByVal withStandIns As Boolean = True) As WorkItem
+        ' The connectivity dialog would leave a Windows Forms synchronization context on the test's
+        ' thread, which no message loop runs; Mono's HTTP client now and then waits on it, and the
+        ' module's next call then times out.
+        WindowsFormsSynchronizationContext.AutoInstall = False
         If withStandIns Then OpenStandIns()
         Dim root As New WorkItem()
         root.Items.Add(isConnected, "Connected")
