@@ -1438,25 +1438,23 @@ Public Class VendorManagementProxyService
     ''' GetAllVendorReadOnly, with that call's re-login and retry handling.
     ''' </summary>
     Public Function GetVendorIsValid(ByVal ffVendorID As String) As String Implements IVendorManagementProxyService.GetVendorIsValid
-        Dim _allVendors As New TALMEBEX.Services.VendorManagement.BusinessObjects.VendorReadOnlyDatasetEntity
-        _allVendors = Me.GetAllVendorReadOnly
+        Dim allVendors As TALMEBEX.Services.VendorManagement.BusinessObjects.VendorReadOnlyDatasetEntity = Me.GetAllVendorReadOnly
         ' VendorReadOnlyList must not be Nothing, or the loop below throws NullReferenceException.
-        Dim _allVendorReadOnly As TALMEBEX.Services.VendorManagement.BusinessObjects.VendorReadOnly() = _allVendors.VendorReadOnlyList
 
-        Dim _resultStoreName As String = String.Empty
+        Dim resultStoreName As String = String.Empty
 
         ' The loop has no early exit, so when several vendors match, the last one in the list
         ' wins.
-        For Each _vendor As VendorReadOnly In _allVendorReadOnly
+        For Each vendor As VendorReadOnly In allVendors.VendorReadOnlyList
             ' Case is folded with ToUpper in the current culture; for example, "ab12" matches a
             ' vendor stored as "AB12". ffVendorID must not be Nothing, or this line throws
             ' NullReferenceException.
-            If _vendor.FFVendorID.ToString.ToUpper.ToString = ffVendorID.ToUpper.ToString Then
-                _resultStoreName = _vendor.StoreName
+            If vendor.FFVendorID.ToString.ToUpper = ffVendorID.ToUpper Then
+                resultStoreName = vendor.StoreName
             End If
         Next
 
-        Return _resultStoreName
+        Return resultStoreName
     End Function
 
     ''' <summary>
