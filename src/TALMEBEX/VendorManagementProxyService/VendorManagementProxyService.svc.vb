@@ -116,18 +116,18 @@ Public Class VendorManagementProxyService
             ' Example: fault message "Save failed", detail message "Vendor locked" and one
             ' exception entry "x" give three lines joined by vbCrLf: "Save failed", "Vendor
             ' locked", "x".
-            Dim sb As String = ex.Message & vbCrLf & ex.Detail.Message
+            Dim message As String = ex.Message & vbCrLf & ex.Detail.Message
             ' Detail.Exceptions must not be Nothing here; otherwise the loop throws
             ' NullReferenceException instead of the detailed exception.
             For Each s As String In ex.Detail.Exceptions
-                sb &= vbCrLf & s
+                message &= vbCrLf & s
             Next
             ' Keeps the first 2000 characters. For example, a 2,150-character text loses its last
             ' 150 characters, so trailing Detail.Exceptions lines are dropped first.
-            If sb.Length > 2000 Then
-                sb = sb.Substring(0, 2000)
+            If message.Length > 2000 Then
+                message = message.Substring(0, 2000)
             End If
-            Dim detailEx As New Exception(sb, ex.InnerException)
+            Dim detailEx As New Exception(message, ex.InnerException)
             ' Callers can read the service's error id from Data("ErrorID") on the thrown
             ' exception. The entry is absent when ErrorId equals its type's default value.
             If Not (detailEx.Data Is Nothing) AndAlso Not (ex.Detail.ErrorId = Nothing) Then
